@@ -1,0 +1,173 @@
+Option Strict Off
+Option Explicit On
+Imports Microsoft.VisualBasic.Compatibility
+''' <summary>
+''' Full-screen backdrop sized to the virtual screen, either tinted or showing a placed picture, as
+''' set in config.bst.
+''' </summary>
+Friend Class back
+    Inherits System.Windows.Forms.Form
+    Dim hBGWindow As Integer
+    Dim pt As POINTAPI
+    Dim nMousePosition As Integer
+
+    Const SM_CXVIRTUALSCREEN As Short = 78
+    Const SM_CYVIRTUALSCREEN As Short = 79
+    Const SM_CMONITORS As Short = 80
+    Const SM_SAMEDISPLAYFORMAT As Short = 81
+
+    Private Declare Function GetSystemMetrics Lib "user32" (ByVal nIndex As Integer) As Integer
+
+    ReadOnly Property VirtualScreenWidth() As Integer
+        Get
+            VirtualScreenWidth = GetSystemMetrics(SM_CXVIRTUALSCREEN)
+        End Get
+    End Property
+    ReadOnly Property VirtualScreenHeight() As Integer
+        Get
+            VirtualScreenHeight = GetSystemMetrics(SM_CYVIRTUALSCREEN)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Passes focus on to frmMain each time this form receives it.
+    ''' </summary>
+    Private Sub back_GotFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.GotFocus
+        frmMain.Focus()
+    End Sub
+
+    Private Sub back_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        ShowCursor(False)
+        Dim b3, G3, r3, height, width As String
+        Dim top, left, pic, ver As String
+        Dim sle, sle2 As String
+
+        ' OP2 "0" or "2" shows the form at 10% opacity; "1" or "3" makes it visible but keeps the
+        ' designer's opacity of 0; any other value changes nothing.
+        sle = Readini("OP", "OP2", My.Application.Info.DirectoryPath & "\config.bst")
+        If sle = "3" Then
+            Me.Visible = True
+        End If
+        If sle = "0" Then
+            Me.Visible = True
+            Me.Opacity = 10 / 100
+        End If
+        If sle = "2" Then
+            Me.Visible = True
+            Me.Opacity = 10 / 100
+        End If
+        If sle = "1" Then
+            Me.Visible = True
+        End If
+
+
+        ' A tint red of "NONE" hides the backdrop; otherwise each tint value goes through CInt and
+        ' RGB, so it is expected to be an integer from 0 to 255.
+        r3 = Readini("tint", "tintr", My.Application.Info.DirectoryPath & "\config.bst")
+        G3 = Readini("tint", "tintg", My.Application.Info.DirectoryPath & "\config.bst")
+        b3 = Readini("tint", "tintb", My.Application.Info.DirectoryPath & "\config.bst")
+
+        sle2 = Readini("OP", "OP", My.Application.Info.DirectoryPath & "\config.bst")
+        If r3 = "NONE" Then
+            Me.Visible = False
+        Else
+            pic = Readini("image", "imgpath", My.Application.Info.DirectoryPath & "\config.bst")
+            top = Readini("image", "enabled", My.Application.Info.DirectoryPath & "\config.bst")
+
+            sle = Readini("background", "enabled", My.Application.Info.DirectoryPath & "\config.bst")
+            ' With Option Strict Off the entry is converted to a number for this test; a
+            ' non-numeric entry throws.
+            If top = 1 Then
+                r3 = Readini("image", "tintr", My.Application.Info.DirectoryPath & "\config.bst")
+                G3 = Readini("image", "tintg", My.Application.Info.DirectoryPath & "\config.bst")
+                b3 = Readini("image", "tintb", My.Application.Info.DirectoryPath & "\config.bst")
+                Me.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(CInt(r3), CInt(G3), CInt(b3)))
+                newimage.Visible = True
+                ' A missing or unopenable picture hides the box, but the placement below still
+                ' runs.
+                If FileExists(pic) = True Then
+                Else
+                    newimage.Visible = False
+                    GoTo finale
+                End If
+                newimage.Image = System.Drawing.Bitmap.FromFile(pic)
+finale:
+                ' Pixels times 15 gives twips at 96 DPI, e.g. 1920 px is 28800 twips;
+                ' TwipsToPixelsX below converts back using the actual DPI.
+                width = VirtualScreenWidth * 15
+
+                height = VirtualScreenHeight * 15
+
+                ver = Readini("skin", "loc", My.Application.Info.DirectoryPath & "\config.bst")
+
+                Dim iWidth, iHeight As Integer
+
+                ' loc 1 to 9 is a 3x3 grid read row by row (1 top-left, 5 centre, 9 bottom-right);
+                ' other values keep the designer position. Offsets use the box's current size,
+                ' e.g. loc 9 with a 17 px box on 1920 px gives x = 28800 - 255 twips = 1903 px.
+                If ver = 1 Then
+                    newimage.SetBounds(0, 0, 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
+                End If
+                If ver = 2 Then
+                    iWidth = VB6.PixelsToTwipsX(newimage.Width) / 2
+                    newimage.SetBounds(VB6.TwipsToPixelsX((CDbl(width) / 2) - iWidth), 0, 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
+                End If
+                If ver = 3 Then
+                    iWidth = VB6.PixelsToTwipsX(newimage.Width)
+                    newimage.SetBounds(VB6.TwipsToPixelsX((CDbl(width) - iWidth)), 0, 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
+                End If
+                If ver = 4 Then
+                    iHeight = VB6.PixelsToTwipsY(newimage.Height) / 2
+                    newimage.SetBounds(0, VB6.TwipsToPixelsY((CDbl(height) / 2) - iHeight), 0, 0, BoundsSpecified.Y Or BoundsSpecified.X)
+                End If
+                If ver = 5 Then
+                    iWidth = VB6.PixelsToTwipsX(newimage.Width) / 2
+                    iHeight = VB6.PixelsToTwipsY(newimage.Height) / 2
+                    newimage.SetBounds(VB6.TwipsToPixelsX((CDbl(width) / 2) - iWidth), VB6.TwipsToPixelsY((CDbl(height) / 2) - iHeight), 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
+                End If
+                If ver = 6 Then
+                    iWidth = VB6.PixelsToTwipsX(newimage.Width)
+                    iHeight = VB6.PixelsToTwipsY(newimage.Height) / 2
+                    newimage.SetBounds(VB6.TwipsToPixelsX((CDbl(width) - iWidth)), VB6.TwipsToPixelsY((CDbl(height) / 2) - iHeight), 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
+                End If
+                If ver = 7 Then
+                    iHeight = VB6.PixelsToTwipsY(newimage.Height)
+                    newimage.SetBounds(0, VB6.TwipsToPixelsY((CDbl(height) - iHeight)), 0, 0, BoundsSpecified.Y Or BoundsSpecified.X)
+                End If
+                If ver = 8 Then
+                    iWidth = VB6.PixelsToTwipsX(newimage.Width) / 2
+                    iHeight = VB6.PixelsToTwipsY(newimage.Height)
+                    newimage.SetBounds(VB6.TwipsToPixelsX((CDbl(width) / 2) - iWidth), VB6.TwipsToPixelsY((CDbl(height) - iHeight)), 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
+                End If
+                If ver = 9 Then
+                    iWidth = VB6.PixelsToTwipsX(newimage.Width)
+                    iHeight = VB6.PixelsToTwipsY(newimage.Height)
+                    newimage.SetBounds(VB6.TwipsToPixelsX((CDbl(width) - iWidth)), VB6.TwipsToPixelsY((CDbl(height) - iHeight)), 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
+                End If
+                ' The box is resized to the primary screen only after placement, so the offsets
+                ' above never use this size.
+                newimage.Width = Screen.PrimaryScreen.Bounds.Width
+                newimage.Height = Screen.PrimaryScreen.Bounds.Height
+                Me.SetBounds(0, 0, VB6.TwipsToPixelsX(CDbl(width)), VB6.TwipsToPixelsY(CDbl(height)))
+            Else
+                Me.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(CInt(r3), CInt(G3), CInt(b3)))
+                width = VirtualScreenWidth * 15
+                height = VirtualScreenHeight * 15
+                Me.SetBounds(0, 0, VB6.TwipsToPixelsX(CDbl(width)), VB6.TwipsToPixelsY(CDbl(height)))
+            End If
+        End If
+    End Sub
+''' <summary>
+''' True only if the file opens for input; uses file number 1, and any error, including a number
+''' already in use, gives False.
+''' </summary>
+Private Function FileExists(ByRef FullFileName As String) As Boolean
+    On Error GoTo Errhandler
+    FileOpen(1, FullFileName, OpenMode.Input)
+    FileClose(1)
+    FileExists = True
+    Exit Function
+Errhandler:
+    FileExists = False
+End Function
+End Class
