@@ -376,6 +376,38 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Public Sub FadeinFunction(ByVal time As String, ByVal method As Integer, ByVal frmmainopacity As Double, ByVal backopacity As Double)
+        ' The twin of FadeoutFunction, raising opacity from its current value up to the target:
+        ' method 3 fades TestFront in, 1 TestBack and 2 both, in the same number of steps.
+        Dim fadefloat As Integer = CInt(time * 10)
+        Dim steptimes1 As Integer = CInt((frmmainopacity * 100) - (TestFront.Opacity * 100))
+        Dim steptimes2 As Integer = CInt((backopacity * 100) - (TestBack.Opacity * 100))
+        If method = 3 Then
+            For a = 1 To steptimes1
+                TestFront.Opacity += 0.01
+                TestFront.Refresh()
+                Threading.Thread.Sleep(fadefloat)
+            Next
+
+        ElseIf method = 2 Then
+            Dim raiseopacity As Double = (steptimes2 / 100) / steptimes1
+            For a = 1 To steptimes1
+                TestFront.Opacity += 0.01
+                TestFront.Refresh()
+                TestBack.Opacity += raiseopacity
+                TestBack.Refresh()
+                Threading.Thread.Sleep(fadefloat)
+            Next
+
+        ElseIf method = 1 Then
+            For a = 1 To steptimes2
+                TestBack.Opacity += 0.01
+                TestBack.Refresh()
+                Threading.Thread.Sleep(fadefloat)
+            Next
+        End If
+    End Sub
+
     Public Sub FadeoutFunction(ByVal time As String, ByVal method As Integer, ByVal frmmainopacity As Double, ByVal backopacity As Double, ByVal frmmaincurrentopacity As Double, ByVal backcurrentopacity As Double)
         If method = 1 Then
             ' The step count is (current - target) * 100, each step sleeps time * 10 ms, and the

@@ -14,12 +14,8 @@ Module INIAccess
 #Region "INI File Functions"
 
     ' This function saves a value to a .ini file ( Call WriteINI(Sectionname, Keyname, Thevalue, INIPath) ):
-    Private Declare Unicode Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringW" _
-    (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
 
     ' This function loads a value from a .ini file ( Call Readini(Sectionname, Keyname, INIPath) ):
-    Private Declare Unicode Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringW" _
-    (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
 
     Public Function Readini(ByVal SectionName As String, ByVal KeyName As String, ByVal INIPath As String) As String
 
