@@ -36,6 +36,18 @@ Module Helpers
         b.PerformClick()
     End Sub
 
+    ''' <summary>Types Enter into the box, as the keyboard would.</summary>
+    Public Sub PressEnter(ByVal box As TextBox)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {New KeyPressEventArgs(ChrW(13))})
+    End Sub
+
+    ''' <summary>Closes every form that a test left open.</summary>
+    Public Sub CloseAll()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Close()
+        Next
+    End Sub
+
     ''' <summary>Runs the action, closing each message box it shows; returns their texts.</summary>
     Public Function Answering(ByVal action As Action) As List(Of String)
         Dim seen As New List(Of String)

@@ -16,7 +16,6 @@ Friend Class back
     Const SM_CMONITORS As Short = 80
     Const SM_SAMEDISPLAYFORMAT As Short = 81
 
-    Private Declare Function GetSystemMetrics Lib "user32" (ByVal nIndex As Integer) As Integer
 
     ReadOnly Property VirtualScreenWidth() As Integer
         Get

@@ -1,0 +1,95 @@
+Imports BeastLock
+
+Public Class LockTests
+    Implements IDisposable
+
+    ' A config.bst as Config leaves it: a plain tint backdrop, and a password when one is given.
+    Private Sub Lock(ByVal password As String, Optional ByVal pasloc As String = "5")
+        NoConfig()
+        WriteINI("Pass", "Pword", If(password = "", "", encrypt(password)), ConfigFile)
+        WriteINI("tint", "tintr", "0", ConfigFile)
+        WriteINI("tint", "tintg", "0", ConfigFile)
+        WriteINI("tint", "tintb", "0", ConfigFile)
+        WriteINI("image", "enabled", "0", ConfigFile)
+        WriteINI("skin", "pasloc", pasloc, ConfigFile)
+    End Sub
+
+    <Fact>
+    Public Sub RightPasswordEndsTheLock()
+        Lock("beast")
+        Dim f As frmMain = BeastLock.My.MyProject.Forms.frmMain
+        f.Show()
+        Dim b As back = BeastLock.My.MyProject.Forms.back
+        Assert.True(b.Visible)
+        f.Text1.Text = "beast"
+        PressEnter(f.Text1)
+        Assert.True(f.IsDisposed)
+        Assert.True(b.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordShowsErrorAndKeepsTheLock()
+        Lock("beast")
+        Dim f As frmMain = BeastLock.My.MyProject.Forms.frmMain
+        f.Show()
+        f.Text1.Text = "cat"
+        PressEnter(f.Text1)
+        Assert.True(BeastLock.My.MyProject.Forms.error_Renamed.Visible)
+        Assert.True(f.Visible)
+        Assert.Equal("", f.Text1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub EmptyStoredPasswordOpensToAnEmptyField()
+        Lock("")
+        Dim f As frmMain = BeastLock.My.MyProject.Forms.frmMain
+        f.Show()
+        PressEnter(f.Text1)
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub MissingConfigShowsErrorzAndNoLock()
+        NoConfig()
+        Dim f As frmMain = BeastLock.My.MyProject.Forms.frmMain
+        f.Show()
+        Application.DoEvents()
+        Dim e As errorz = BeastLock.My.MyProject.Forms.errorz
+        Assert.True(e.Visible)
+        Assert.Contains(Folder, e.RichTextBox1.Text)
+        Assert.False(f.Visible)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(x) TypeOf x Is back)
+    End Sub
+
+    <Fact>
+    Public Sub BackPlacesTheImageAtLoc9()
+        Lock("beast")
+        WriteINI("image", "enabled", "1", ConfigFile)
+        WriteINI("image", "imgpath", Folder & "/gui/ui.png", ConfigFile)
+        WriteINI("image", "tintr", "0", ConfigFile)
+        WriteINI("image", "tintg", "0", ConfigFile)
+        WriteINI("image", "tintb", "0", ConfigFile)
+        WriteINI("skin", "loc", "9", ConfigFile)
+        Dim b As back = BeastLock.My.MyProject.Forms.back
+        b.Show()
+        Dim screen As Rectangle = SystemInformation.VirtualScreen
+        Assert.True(b.newimage.Visible)
+        ' The designer's 17 x 9 box, as the form's font scaled it, sits in the bottom-right corner.
+        Dim scale As SizeF = b.CurrentAutoScaleDimensions
+        Assert.Equal(New Point(screen.Width - CInt(17 * scale.Width / 6), screen.Height - CInt(9 * scale.Height / 13)), b.newimage.Location)
+        Assert.Equal(screen.Size, b.Size)
+    End Sub
+
+    <Fact>
+    Public Sub PasswordBoxSitsAtPasloc6()
+        Lock("beast", "6")
+        Dim f As frmMain = BeastLock.My.MyProject.Forms.frmMain
+        f.Show()
+        Dim screen As Rectangle = SystemInformation.VirtualScreen
+        Assert.Equal(New Point(screen.Width - f.Width, (screen.Height - f.Height) \ 2), f.Location)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+End Class
