@@ -45,6 +45,45 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub Option15_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Option15.CheckedChanged
+        If sender.Checked = True Then
+            Option21.Checked = False
+            WriteINI("skin", "pasloc", "6", My.Application.Info.DirectoryPath & "/config.bst")
+        End If
+    End Sub
+
+    Private Sub Option14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Option14.CheckedChanged
+        If sender.Checked = True Then
+            Option21.Checked = False
+            WriteINI("skin", "pasloc", "7", My.Application.Info.DirectoryPath & "/config.bst")
+        End If
+    End Sub
+
+    Private Sub Option13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Option13.CheckedChanged
+        If sender.Checked = True Then
+            Option21.Checked = False
+            WriteINI("skin", "pasloc", "8", My.Application.Info.DirectoryPath & "/config.bst")
+        End If
+    End Sub
+
+    Private Sub Option12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Option12.CheckedChanged
+        If sender.Checked = True Then
+            Option21.Checked = False
+            WriteINI("skin", "pasloc", "9", My.Application.Info.DirectoryPath & "/config.bst")
+        End If
+    End Sub
+
+    Private Sub Option21_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Option21.CheckedChanged
+        If sender.Checked = True Then
+            ' Option12 to Option20 sit in Picture2, another container, so they are unticked here.
+            For Each o As RadioButton In New RadioButton() {Option12, Option13, Option14, Option15, Option16, Option17, Option18, Option19, Option20}
+                o.Checked = False
+            Next
+            ' 10 is read by the lock as centred on the primary screen.
+            WriteINI("skin", "pasloc", "10", My.Application.Info.DirectoryPath & "/config.bst")
+        End If
+    End Sub
+
     Private Sub Check1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check1.CheckedChanged
         ' op2 packs both boxes into one value: both ticked = 1, Check1 only = 2, Check2 only = 3,
         ' neither = 0. Check2_CheckedChanged repeats this mapping and the two must stay identical.
@@ -118,7 +157,7 @@ Partial Public Class Form1
         sld_Control3.Value = txt_B.Text
     End Sub
 
-    Private Sub sld_Control_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub sld_Control_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sld_Control.Scroll
         pic_Colour.BackColor = ColorTranslator.FromOle(RGB(sld_Control.Value, sld_Control2.Value, sld_Control3.Value))
         ' Setting the text raises txt_R_TextChanged, which writes the same value back to the
         ' slider. Because the value is unchanged, the updates stop there.
@@ -334,7 +373,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
         If CheckBox5.Checked = True Then
             If CheckBox4.Checked = True Then
                 ' These two writes use a backslash, while the rest of the form uses "/". Windows
@@ -351,7 +390,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
         If CheckBox5.Checked = True Then
             CheckBox4.Enabled = True
             Dim keyValue As String = My.Application.Info.DirectoryPath & "\Beast Lock Service.exe"

@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' missing-image and empty-skin checks only show a message: the other keys are still written
     ''' and the form stays open.
     ''' </summary>
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         ' The opacity is built as text, not computed: a slider value of 8 writes "0.8".
         INIAccess.WriteINI("OP", "OP", "0." & Slider1.Value, My.Application.Info.DirectoryPath & "/config.bst")
         ' In Visual Basic a SelectedItem of Nothing compares equal to "", so with no sound chosen
@@ -140,7 +140,7 @@ Partial Public Class Form1
     ''' Writes the same keys in the same order as Button7_Click. The difference is that errFlag
     ''' decides whether the form closes afterwards.
     ''' </summary>
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         INIAccess.WriteINI("OP", "OP", "0." & Slider1.Value, My.Application.Info.DirectoryPath & "/config.bst")
         If ComboBox6.SelectedItem = "" Then
         Else
@@ -268,7 +268,7 @@ Partial Public Class Form1
     ''' Each checkbox writes its key at once on every change, as "1" or "0", without waiting for a
     ''' save button.
     ''' </summary>
-    Private Sub CheckBox6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox6.CheckedChanged
         If CheckBox6.Checked = True Then
             INIAccess.WriteINI("Icons", "Disapear", "1", My.Application.Info.DirectoryPath & "/config.bst")
         Else
@@ -276,7 +276,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox7.CheckedChanged
         If CheckBox7.Checked = True Then
             INIAccess.WriteINI("TaskBar", "Disapear", "1", My.Application.Info.DirectoryPath & "/config.bst")
         Else
@@ -289,7 +289,7 @@ Partial Public Class Form1
     ''' Saves only the sound "file" key, using the same empty-selection rule and the same path
     ''' building as the full save.
     ''' </summary>
-    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If ComboBox4.SelectedItem = "" Then
         Else
             INIAccess.WriteINI("sound", "file", My.Application.Info.DirectoryPath & "\sound\" & ComboBox4.SelectedItem, My.Application.Info.DirectoryPath & "/config.bst")
@@ -297,7 +297,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
         If CheckBox3.Checked = True Then
             INIAccess.WriteINI("sound", "enabled", "1", My.Application.Info.DirectoryPath & "/config.bst")
         Else
@@ -308,7 +308,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Saves only the "correct" sound path. An empty selection leaves the stored value unchanged.
     ''' </summary>
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         If ComboBox5.SelectedItem = "" Then
         Else
             INIAccess.WriteINI("sound", "correct", My.Application.Info.DirectoryPath & "\sound\" & ComboBox5.SelectedItem, My.Application.Info.DirectoryPath & "/config.bst")
@@ -319,14 +319,14 @@ Partial Public Class Form1
     ''' <summary>
     ''' Saves only the "startup" sound path. An empty selection leaves the stored value unchanged.
     ''' </summary>
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         If ComboBox6.SelectedItem = "" Then
         Else
             INIAccess.WriteINI("sound", "startup", My.Application.Info.DirectoryPath & "\sound\" & ComboBox6.SelectedItem, My.Application.Info.DirectoryPath & "/config.bst")
         End If
     End Sub
 
-    Private Sub CheckBox8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox8.CheckedChanged
         If CheckBox8.Checked = True Then
             INIAccess.WriteINI("sound", "correctenabled", "1", My.Application.Info.DirectoryPath & "/config.bst")
         Else
@@ -334,7 +334,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox9.CheckedChanged
         If CheckBox9.Checked = True Then
             INIAccess.WriteINI("sound", "startupenabled", "1", My.Application.Info.DirectoryPath & "/config.bst")
         Else

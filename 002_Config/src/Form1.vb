@@ -80,4 +80,60 @@ Partial Public Class Form1
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
+
+    ''' <summary>
+    ''' Without config.bst, Form3 offers to rebuild it. The skin list is "(Default)" and the files
+    ''' in gui\; the three sound lists are the files in sound\.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If FileExists(My.Application.Info.DirectoryPath & "\config.bst") = False Then
+            Form3.Show()
+        End If
+        Combo1.Items.Add("(Default)")
+        For Each f As String In System.IO.Directory.GetFiles(My.Application.Info.DirectoryPath & "/gui")
+            Combo1.Items.Add(System.IO.Path.GetFileName(f))
+        Next
+        For Each f As String In System.IO.Directory.GetFiles(My.Application.Info.DirectoryPath & "/sound")
+            ComboBox4.Items.Add(System.IO.Path.GetFileName(f))
+            ComboBox5.Items.Add(System.IO.Path.GetFileName(f))
+            ComboBox6.Items.Add(System.IO.Path.GetFileName(f))
+        Next
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Saves only the skin, by the same rule as Button7_Click.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If Combo1.Text = "(Default)" Then
+            INIAccess.WriteINI("skin", "box", My.Application.Info.DirectoryPath & "\gui\ui.png", My.Application.Info.DirectoryPath & "/config.bst")
+        ElseIf Combo1.Text = "" Then
+            MsgBox("Please Select a Valid skin")
+        Else
+            INIAccess.WriteINI("skin", "box", My.Application.Info.DirectoryPath & "\gui\" & Combo1.Text, My.Application.Info.DirectoryPath & "/config.bst")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Stores the new password (TextBox1, confirmed in TextBox2) when the old one (TextBox3) is
+    ''' right, and clears the three boxes.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' encrypt and decrypt change their ByRef argument, so each is handed a copy.
+        Dim pword As String = INIAccess.Readini("Pass", "Pword", My.Application.Info.DirectoryPath & "/config.bst")
+        Dim newpass As String = TextBox1.Text
+        If TextBox3.Text <> decrypt(pword) Then
+            MsgBox("The old password is incorrect.")
+        ElseIf TextBox1.Text <> TextBox2.Text Then
+            MsgBox("The new password and its confirmation do not match.")
+        Else
+            INIAccess.WriteINI("Pass", "Pword", encrypt(newpass), My.Application.Info.DirectoryPath & "/config.bst")
+            TextBox1.Text = ""
+            TextBox2.Text = ""
+            TextBox3.Text = ""
+        End If
+    End Sub
 End Class
