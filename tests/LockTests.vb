@@ -89,6 +89,20 @@ Public Class LockTests
         Assert.Equal(New Point(screen.Width - f.Width, (screen.Height - f.Height) \ 2), f.Location)
     End Sub
 
+    <Fact>
+    Public Sub FadeInBringsBothFormsBackToTheirOpacity()
+        Lock("beast")
+        WriteINI("OP", "OP2", "0", ConfigFile)
+        WriteINI("fade", "Enabled", "1", ConfigFile)
+        WriteINI("fade", "Fadein", "0", ConfigFile)
+        WriteINI("fade", "FadeMethod", "Password Box & Background", ConfigFile)
+        Dim f As frmMain = BeastLock.My.MyProject.Forms.frmMain
+        f.Show()
+        Application.DoEvents()
+        Assert.Equal(1.0, f.Opacity, 2)
+        Assert.Equal(0.1, BeastLock.My.MyProject.Forms.back.Opacity, 2)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAll()
     End Sub
