@@ -182,7 +182,9 @@ Public Class ConfigTests
         f.FadeinFunction("0", 2, 1, 1)
         Assert.Equal(1.0, front.Opacity, 2)
         Assert.Equal(1.0, back.Opacity, 2)
-        f.FadeoutFunction("0", 2, 0, 0, 1, 1)
+        front.Opacity = 0.6
+        back.Opacity = 0.8
+        f.FadeoutFunction("0", 2, 0, 0, 0.6, 0.8)
         Assert.Equal(0.0, front.Opacity, 2)
         Assert.Equal(0.0, back.Opacity, 2)
     End Sub

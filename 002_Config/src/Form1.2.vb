@@ -470,7 +470,7 @@ Partial Public Class Form1
             Dim steptimes2 As Integer = CInt((backcurrentopacity * 100) - (backopacity * 100))
             ' This per-step drop lets TestBack reach its target in the same number of steps as
             ' TestFront. Example: 100 steps each gives ((1) / (1)) / 100 = 0.01.
-            Dim reduceopacity As Double = ((steptimes1 / 100) / (steptimes2 / 100)) / 100
+            Dim reduceopacity As Double = ((steptimes2 / 100) / (steptimes1 / 100)) / 100
             For a = 1 To steptimes1
                 TestFront.Opacity -= 0.01
                 TestFront.Refresh()
