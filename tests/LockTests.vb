@@ -61,8 +61,7 @@ Public Class LockTests
         Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(x) TypeOf x Is back)
     End Sub
 
-    <Fact>
-    Public Sub BackPlacesTheImageAtLoc9()
+    Private Sub ImageAtLoc9()
         Lock("beast")
         WriteINI("image", "enabled", "1", ConfigFile)
         WriteINI("image", "imgpath", Folder & "/gui/ui.png", ConfigFile)
@@ -70,14 +69,32 @@ Public Class LockTests
         WriteINI("image", "tintg", "0", ConfigFile)
         WriteINI("image", "tintb", "0", ConfigFile)
         WriteINI("skin", "loc", "9", ConfigFile)
+    End Sub
+
+    <Fact>
+    Public Sub BackPlacesTheImageAtLoc9()
+        ImageAtLoc9()
         Dim b As back = BeastLock.My.MyProject.Forms.back
         b.Show()
         Dim screen As Rectangle = SystemInformation.VirtualScreen
         Assert.True(b.newimage.Visible)
-        ' The designer's 17 x 9 box, as the form's font scaled it, sits in the bottom-right corner.
-        Dim scale As SizeF = b.CurrentAutoScaleDimensions
-        Assert.Equal(New Point(screen.Width - CInt(17 * scale.Width / 6), screen.Height - CInt(9 * scale.Height / 13)), b.newimage.Location)
+        ' The 32 x 32 picture's top-left corner, where the box draws it, is 32 px from each edge.
+        Assert.Equal(New Point(screen.Width - 32, screen.Height - 32), b.newimage.Location)
         Assert.Equal(screen.Size, b.Size)
+    End Sub
+
+    <Fact>
+    Public Sub BackFitsTheScreenAt120Dpi()
+        ImageAtLoc9()
+        ' The DPI is read once a process, so back runs in one of its own (Program.vb), at 120.
+        IO.File.WriteAllText(IO.Path.Combine(Folder, "dpi120"), "Xft.dpi: 120" & vbLf)
+        Dim s As New ProcessStartInfo("mono", """" & GetType(Helpers).Assembly.Location & """ back") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        s.EnvironmentVariables("XENVIRONMENT") = IO.Path.Combine(Folder, "dpi120")
+        Dim p As Process = Process.Start(s)
+        Dim said As String = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Dim screen As Size = SystemInformation.VirtualScreen.Size
+        Assert.Equal(New Rectangle(Point.Empty, screen).ToString() & " " & New Point(screen.Width - 32, screen.Height - 32).ToString(), said.Trim())
     End Sub
 
     <Fact>

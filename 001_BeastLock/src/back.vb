@@ -90,20 +90,22 @@ Friend Class back
                     GoTo finale
                 End If
                 newimage.Image = System.Drawing.Bitmap.FromFile(pic)
+                newimage.Size = newimage.Image.Size
 finale:
-                ' Pixels times 15 gives twips at 96 DPI, e.g. 1920 px is 28800 twips;
-                ' TwipsToPixelsX below converts back using the actual DPI.
-                width = VirtualScreenWidth * 15
+                ' The screen's size in twips at the actual DPI, e.g. 1920 px is 28800 twips at 96
+                ' DPI; TwipsToPixelsX below converts back at the same DPI.
+                width = VB6.PixelsToTwipsX(VirtualScreenWidth)
 
-                height = VirtualScreenHeight * 15
+                height = VB6.PixelsToTwipsY(VirtualScreenHeight)
 
                 ver = Readini("skin", "loc", My.Application.Info.DirectoryPath & "\config.bst")
 
                 Dim iWidth, iHeight As Integer
 
                 ' loc 1 to 9 is a 3x3 grid read row by row (1 top-left, 5 centre, 9 bottom-right);
-                ' other values keep the designer position. Offsets use the box's current size,
-                ' e.g. loc 9 with a 17 px box on 1920 px gives x = 28800 - 255 twips = 1903 px.
+                ' other values keep the designer position. Offsets use the box's current size, the
+                ' picture's, e.g. loc 9 with a 200 px picture on 1920 px at 96 DPI gives
+                ' x = 28800 - 3000 twips = 1720 px.
                 If ver = 1 Then
                     newimage.SetBounds(0, 0, 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
                 End If
@@ -150,8 +152,8 @@ finale:
                 Me.SetBounds(0, 0, VB6.TwipsToPixelsX(CDbl(width)), VB6.TwipsToPixelsY(CDbl(height)))
             Else
                 Me.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(CInt(r3), CInt(G3), CInt(b3)))
-                width = VirtualScreenWidth * 15
-                height = VirtualScreenHeight * 15
+                width = VB6.PixelsToTwipsX(VirtualScreenWidth)
+                height = VB6.PixelsToTwipsY(VirtualScreenHeight)
                 Me.SetBounds(0, 0, VB6.TwipsToPixelsX(CDbl(width)), VB6.TwipsToPixelsY(CDbl(height)))
             End If
         End If

@@ -14,10 +14,14 @@ Friend Class error_Renamed
     End Sub
 
     ''' <summary>
-    ''' Timer2 keeps running after hiding, so a dialog shown again can be hidden in under three
-    ''' seconds.
+    ''' Timer2 starts afresh each time the dialog is shown and stops when it hides, so each
+    ''' showing stays up for three seconds.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer2.Tick
         Me.Visible = False
+    End Sub
+
+    Private Sub error_Renamed_VisibleChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.VisibleChanged
+        Timer2.Enabled = Me.Visible
     End Sub
 End Class
