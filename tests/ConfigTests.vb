@@ -20,6 +20,8 @@ Public Class ConfigTests
     <Fact>
     Public Sub BackgroundSetWritesTintAndOpacity()
         Dim f As Form1 = Opened()
+        f.txt_R.Text = "-5"
+        Assert.Equal("0", f.txt_R.Text)
         f.txt_R.Text = "12"
         f.txt_G.Text = "34"
         f.txt_B.Text = "56"

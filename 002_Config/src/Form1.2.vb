@@ -128,6 +128,8 @@ Partial Public Class Form1
             txt_R.Text = 0
         ElseIf txt_R.Text > 255 Then
             txt_R.Text = 255
+        ElseIf txt_R.Text < 0 Then
+            txt_R.Text = 0
         End If
         ' RGB packs the channels as 0x00BBGGRR, and FromOle reads that same layout. Example:
         ' R=255, G=0, B=0 gives 255, which is pure red.
@@ -142,6 +144,8 @@ Partial Public Class Form1
             txt_G.Text = 0
         ElseIf txt_G.Text > 255 Then
             txt_G.Text = 255
+        ElseIf txt_G.Text < 0 Then
+            txt_G.Text = 0
         End If
         pic_Colour.BackColor = ColorTranslator.FromOle(RGB(sld_Control.Value, txt_G.Text, sld_Control3.Value))
         sld_Control2.Value = txt_G.Text
@@ -152,6 +156,8 @@ Partial Public Class Form1
             txt_B.Text = 0
         ElseIf txt_B.Text > 255 Then
             txt_B.Text = 255
+        ElseIf txt_B.Text < 0 Then
+            txt_B.Text = 0
         End If
         pic_Colour.BackColor = ColorTranslator.FromOle(RGB(sld_Control.Value, sld_Control2.Value, txt_B.Text))
         sld_Control3.Value = txt_B.Text
@@ -182,10 +188,10 @@ Partial Public Class Form1
         With dlgOpenImg
             .Title = "Open Image"
             .Filter = "Images files|*.jpg;*.bmp;*.png;*.gif;*.jpeg"
-            ' The dialog result is not checked, so Text2 takes whatever FileName holds after the
-            ' dialog closes.
-            .ShowDialog()
-            Text2.Text = dlgOpenImg.FileName
+            ' Text2 takes the chosen file only when the dialog is answered with Open.
+            If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                Text2.Text = dlgOpenImg.FileName
+            End If
         End With
     End Sub
 

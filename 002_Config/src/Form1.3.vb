@@ -212,16 +212,14 @@ Partial Public Class Form1
             noFlag = noFlag + 1
         End If
 
-        ' A missing position does not set errFlag, so the form can still close without a position
-        ' having been saved.
-        If noFlag = 9 Then
+        ' errFlag is set by a missing position, an empty image path or an empty skin. It only
+        ' stops the close. Every key already written before the check stays written.
+        Dim errFlag As Integer = 0
 
+        If noFlag = 9 Then
+            errFlag = 1
             MsgBox("ERROR: Please select a position for Locked! box.")
         End If
-
-        ' errFlag is set by an empty image path or an empty skin. It only stops the close. Every
-        ' key already written before the check stays written.
-        Dim errFlag As Integer = 0
 
         If Option11.Checked Then
             If Text2.Text = "" Then
