@@ -1,5 +1,5 @@
 ''' <summary>
-''' Runs one step of a program that ends the process, for a test to watch from outside:
+''' Runs one step of a program in a process of its own, for a test to watch from outside:
 ''' "rebuild" presses Form3's "Rebuild Config.bst", which ends Config; "back" shows the lock's
 ''' backdrop and prints its bounds and the picture's place.
 ''' </summary>
