@@ -37,50 +37,50 @@ Friend Class back
 
     Private Sub back_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ShowCursor(False)
-        Dim b3, G3, r3, height, width As String
-        Dim top, left, pic, ver As String
-        Dim sle, sle2 As String
+        Dim tintb, tintg, tintr, height, width As String
+        Dim imgenabled, pic, loc As String
+        Dim setting, op As String
 
         ' OP2 "0" or "2" shows the form at 10% opacity; "1" or "3" makes it visible but keeps the
         ' designer's opacity of 0; any other value changes nothing.
-        sle = Readini("OP", "OP2", My.Application.Info.DirectoryPath & "\config.bst")
-        If sle = "3" Then
+        setting = Readini("OP", "OP2", My.Application.Info.DirectoryPath & "\config.bst")
+        If setting = "3" Then
             Me.Visible = True
         End If
-        If sle = "0" Then
-            Me.Visible = True
-            Me.Opacity = 10 / 100
-        End If
-        If sle = "2" Then
+        If setting = "0" Then
             Me.Visible = True
             Me.Opacity = 10 / 100
         End If
-        If sle = "1" Then
+        If setting = "2" Then
+            Me.Visible = True
+            Me.Opacity = 10 / 100
+        End If
+        If setting = "1" Then
             Me.Visible = True
         End If
 
 
         ' A tint red of "NONE" hides the backdrop; otherwise each tint value goes through CInt and
         ' RGB, so it is expected to be an integer from 0 to 255.
-        r3 = Readini("tint", "tintr", My.Application.Info.DirectoryPath & "\config.bst")
-        G3 = Readini("tint", "tintg", My.Application.Info.DirectoryPath & "\config.bst")
-        b3 = Readini("tint", "tintb", My.Application.Info.DirectoryPath & "\config.bst")
+        tintr = Readini("tint", "tintr", My.Application.Info.DirectoryPath & "\config.bst")
+        tintg = Readini("tint", "tintg", My.Application.Info.DirectoryPath & "\config.bst")
+        tintb = Readini("tint", "tintb", My.Application.Info.DirectoryPath & "\config.bst")
 
-        sle2 = Readini("OP", "OP", My.Application.Info.DirectoryPath & "\config.bst")
-        If r3 = "NONE" Then
+        op = Readini("OP", "OP", My.Application.Info.DirectoryPath & "\config.bst")
+        If tintr = "NONE" Then
             Me.Visible = False
         Else
             pic = Readini("image", "imgpath", My.Application.Info.DirectoryPath & "\config.bst")
-            top = Readini("image", "enabled", My.Application.Info.DirectoryPath & "\config.bst")
+            imgenabled = Readini("image", "enabled", My.Application.Info.DirectoryPath & "\config.bst")
 
-            sle = Readini("background", "enabled", My.Application.Info.DirectoryPath & "\config.bst")
+            setting = Readini("background", "enabled", My.Application.Info.DirectoryPath & "\config.bst")
             ' With Option Strict Off the entry is converted to a number for this test; a
             ' non-numeric entry throws.
-            If top = 1 Then
-                r3 = Readini("image", "tintr", My.Application.Info.DirectoryPath & "\config.bst")
-                G3 = Readini("image", "tintg", My.Application.Info.DirectoryPath & "\config.bst")
-                b3 = Readini("image", "tintb", My.Application.Info.DirectoryPath & "\config.bst")
-                Me.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(CInt(r3), CInt(G3), CInt(b3)))
+            If imgenabled = 1 Then
+                tintr = Readini("image", "tintr", My.Application.Info.DirectoryPath & "\config.bst")
+                tintg = Readini("image", "tintg", My.Application.Info.DirectoryPath & "\config.bst")
+                tintb = Readini("image", "tintb", My.Application.Info.DirectoryPath & "\config.bst")
+                Me.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(CInt(tintr), CInt(tintg), CInt(tintb)))
                 newimage.Visible = True
                 ' A missing or unopenable picture hides the box, but the placement below still
                 ' runs.
@@ -98,7 +98,7 @@ finale:
 
                 height = VB6.PixelsToTwipsY(VirtualScreenHeight)
 
-                ver = Readini("skin", "loc", My.Application.Info.DirectoryPath & "\config.bst")
+                loc = Readini("skin", "loc", My.Application.Info.DirectoryPath & "\config.bst")
 
                 Dim iWidth, iHeight As Integer
 
@@ -106,41 +106,41 @@ finale:
                 ' other values keep the designer position. Offsets use the box's current size, the
                 ' picture's, e.g. loc 9 with a 200 px picture on 1920 px at 96 DPI gives
                 ' x = 28800 - 3000 twips = 1720 px.
-                If ver = 1 Then
+                If loc = 1 Then
                     newimage.SetBounds(0, 0, 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
                 End If
-                If ver = 2 Then
+                If loc = 2 Then
                     iWidth = VB6.PixelsToTwipsX(newimage.Width) / 2
                     newimage.SetBounds(VB6.TwipsToPixelsX((CDbl(width) / 2) - iWidth), 0, 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
                 End If
-                If ver = 3 Then
+                If loc = 3 Then
                     iWidth = VB6.PixelsToTwipsX(newimage.Width)
                     newimage.SetBounds(VB6.TwipsToPixelsX((CDbl(width) - iWidth)), 0, 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
                 End If
-                If ver = 4 Then
+                If loc = 4 Then
                     iHeight = VB6.PixelsToTwipsY(newimage.Height) / 2
                     newimage.SetBounds(0, VB6.TwipsToPixelsY((CDbl(height) / 2) - iHeight), 0, 0, BoundsSpecified.Y Or BoundsSpecified.X)
                 End If
-                If ver = 5 Then
+                If loc = 5 Then
                     iWidth = VB6.PixelsToTwipsX(newimage.Width) / 2
                     iHeight = VB6.PixelsToTwipsY(newimage.Height) / 2
                     newimage.SetBounds(VB6.TwipsToPixelsX((CDbl(width) / 2) - iWidth), VB6.TwipsToPixelsY((CDbl(height) / 2) - iHeight), 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
                 End If
-                If ver = 6 Then
+                If loc = 6 Then
                     iWidth = VB6.PixelsToTwipsX(newimage.Width)
                     iHeight = VB6.PixelsToTwipsY(newimage.Height) / 2
                     newimage.SetBounds(VB6.TwipsToPixelsX((CDbl(width) - iWidth)), VB6.TwipsToPixelsY((CDbl(height) / 2) - iHeight), 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
                 End If
-                If ver = 7 Then
+                If loc = 7 Then
                     iHeight = VB6.PixelsToTwipsY(newimage.Height)
                     newimage.SetBounds(0, VB6.TwipsToPixelsY((CDbl(height) - iHeight)), 0, 0, BoundsSpecified.Y Or BoundsSpecified.X)
                 End If
-                If ver = 8 Then
+                If loc = 8 Then
                     iWidth = VB6.PixelsToTwipsX(newimage.Width) / 2
                     iHeight = VB6.PixelsToTwipsY(newimage.Height)
                     newimage.SetBounds(VB6.TwipsToPixelsX((CDbl(width) / 2) - iWidth), VB6.TwipsToPixelsY((CDbl(height) - iHeight)), 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
                 End If
-                If ver = 9 Then
+                If loc = 9 Then
                     iWidth = VB6.PixelsToTwipsX(newimage.Width)
                     iHeight = VB6.PixelsToTwipsY(newimage.Height)
                     newimage.SetBounds(VB6.TwipsToPixelsX((CDbl(width) - iWidth)), VB6.TwipsToPixelsY((CDbl(height) - iHeight)), 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
@@ -151,7 +151,7 @@ finale:
                 newimage.Height = Screen.PrimaryScreen.Bounds.Height
                 Me.SetBounds(0, 0, VB6.TwipsToPixelsX(CDbl(width)), VB6.TwipsToPixelsY(CDbl(height)))
             Else
-                Me.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(CInt(r3), CInt(G3), CInt(b3)))
+                Me.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(CInt(tintr), CInt(tintg), CInt(tintb)))
                 width = VB6.PixelsToTwipsX(VirtualScreenWidth)
                 height = VB6.PixelsToTwipsY(VirtualScreenHeight)
                 Me.SetBounds(0, 0, VB6.TwipsToPixelsX(CDbl(width)), VB6.TwipsToPixelsY(CDbl(height)))
