@@ -84,7 +84,7 @@ Friend Class frmMain
     ''' one shows error_Renamed and clears the field.
     ''' </summary>
     Private Sub Text1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text1.KeyPress
-        If eventArgs.KeyChar <> ChrW(13) Then Exit Sub
+        If eventArgs.KeyChar <> ControlChars.Cr Then Exit Sub
         eventArgs.Handled = True
         Dim pword As String = Readini("Pass", "Pword", ini)
         If Text1.Text = decrypt(pword) Then
