@@ -180,7 +180,7 @@ Partial Public Class Form1
         txt_B.Text = sld_Control3.Value
     End Sub
 
-    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slider1.Scroll
+    Private Sub Slider1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slider1.Scroll
 
     End Sub
 
@@ -206,58 +206,58 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Command3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command3.Click
-        ' x counts unticked position options. 9 means none of the nine is chosen.
-        Dim x As Int16
-        x = 0
+        ' noFlag counts unticked position options. 9 means none of the nine is chosen.
+        Dim noFlag As Int16
+        noFlag = 0
 
         If Option1.Checked = True Then
             WriteINI("SKIN", "loc", 1, My.Application.Info.DirectoryPath & "/config.bst")
-        Else : x += 1
+        Else : noFlag += 1
         End If
 
         If Option2.Checked = True Then
             WriteINI("SKIN", "loc", 2, My.Application.Info.DirectoryPath & "/config.bst")
-        Else : x += 1
+        Else : noFlag += 1
         End If
 
         If Option3.Checked = True Then
             WriteINI("SKIN", "loc", 3, My.Application.Info.DirectoryPath & "/config.bst")
-        Else : x += 1
+        Else : noFlag += 1
         End If
 
         If Option4.Checked = True Then
             WriteINI("SKIN", "loc", 4, My.Application.Info.DirectoryPath & "/config.bst")
-        Else : x += 1
+        Else : noFlag += 1
         End If
 
         If Option5.Checked = True Then
             WriteINI("SKIN", "loc", 5, My.Application.Info.DirectoryPath & "/config.bst")
-        Else : x += 1
+        Else : noFlag += 1
         End If
 
         If Option6.Checked = True Then
             WriteINI("SKIN", "loc", 6, My.Application.Info.DirectoryPath & "/config.bst")
-        Else : x += 1
+        Else : noFlag += 1
         End If
 
         If Option7.Checked = True Then
             WriteINI("SKIN", "loc", 7, My.Application.Info.DirectoryPath & "/config.bst")
-        Else : x += 1
+        Else : noFlag += 1
         End If
 
         If Option8.Checked = True Then
             WriteINI("SKIN", "loc", 8, My.Application.Info.DirectoryPath & "/config.bst")
-        Else : x += 1
+        Else : noFlag += 1
         End If
 
         If Option9.Checked = True Then
             WriteINI("SKIN", "loc", 9, My.Application.Info.DirectoryPath & "/config.bst")
-        Else : x += 1
+        Else : noFlag += 1
         End If
 
 
         ' The error is shown, but the image settings below are still checked and saved.
-        If x = 9 Then
+        If noFlag = 9 Then
             MsgBox("ERROR: Please select a position for Locked! box.")
         End If
 
@@ -374,7 +374,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TrackBar1_Scroll_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
+    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
 
     End Sub
 
