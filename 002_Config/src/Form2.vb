@@ -20,15 +20,15 @@ Public Class Form2
 #End Region
 #Region "Scroll"
     Private Sub sld_Control3_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sld_Control3.Scroll
-        pic_Colour.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(CInt(sld_Control.Value), CInt(sld_Control2.Value), CInt(sld_Control3.Value)))
+        pic_Colour.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(sld_Control.Value, sld_Control2.Value, sld_Control3.Value))
         txt_B.Text = CStr(sld_Control3.Value)
     End Sub
     Private Sub sld_Control2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sld_Control2.Scroll
-        pic_Colour.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(CInt(sld_Control.Value), CInt(sld_Control2.Value), CInt(sld_Control3.Value)))
+        pic_Colour.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(sld_Control.Value, sld_Control2.Value, sld_Control3.Value))
         txt_G.Text = CStr(sld_Control2.Value)
     End Sub
     Private Sub sld_Control_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sld_Control.Scroll
-        pic_Colour.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(CInt(sld_Control.Value), CInt(sld_Control2.Value), CInt(sld_Control3.Value)))
+        pic_Colour.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(sld_Control.Value, sld_Control2.Value, sld_Control3.Value))
         txt_R.Text = CStr(sld_Control.Value)
     End Sub
 #End Region
